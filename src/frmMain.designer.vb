@@ -1,0 +1,62 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox57 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents mnuHelpAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelpReadmeHTML As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFileSaveAs As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFileExit As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFileLaunch As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFileSave As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFileOpen As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFile As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents chkUseConfig As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents chkExit As System.Windows.Forms.CheckBox
+    Friend WithEvents lstSwitches As System.Windows.Forms.CheckedListBox
+    Friend WithEvents btnLaunch As System.Windows.Forms.Button
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents btnBrowseEXE As System.Windows.Forms.Button
+    Friend WithEvents txtEXE As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveAs As System.Windows.Forms.Button
+    Friend WithEvents fdSave As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents fdOpen As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents tabMain As System.Windows.Forms.TabControl
+    Friend WithEvents lblErr As System.Windows.Forms.Label
+    Friend WithEvents btnLoadConf As System.Windows.Forms.Button
+    Friend WithEvents txtAutoexec As System.Windows.Forms.TextBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox62 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox61 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox60 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox59 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox58 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox54 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox53 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox52 As System.Windows.Forms.ComboBox
+
+End Class
