@@ -1,0 +1,266 @@
+Imports Microsoft.Win32
+
+' The forms share one UI thread's worth of state: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The jobs of JOBS.md, through frmMain as the program joins it. The README's test command gives
+''' the run a HOME of its own, so the settings these tests store are theirs alone.
+''' </summary>
+Public Class frmMainTests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly Forms As New List(Of frmMain)
+
+    Private Const Conf As String =
+        "# A test config" & vbLf &
+        "[sdl]" & vbLf &
+        "fullscreen=true" & vbLf &
+        "# output=opengl" & vbLf &
+        "output=overlay" & vbLf &
+        "keepme=1" & vbLf &
+        "" & vbLf &
+        "[cpu]" & vbLf &
+        "cycles=12000" & vbLf &
+        "" & vbLf &
+        "[custom]" & vbLf &
+        "thing=2" & vbLf &
+        "" & vbLf &
+        "[autoexec]" & vbLf &
+        "# Lines in this section will be run at startup." & vbLf &
+        "mount c /tmp"
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        Registry.CurrentUser.DeleteSubKeyTree("Software\DWL", False)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Form As frmMain In Forms
+            Form.Dispose()
+        Next
+        Registry.CurrentUser.DeleteSubKeyTree("Software\DWL", False)
+        Directory.Delete(Folder, True)
+    End Sub
+
+    Private Function NewForm() As frmMain
+        Dim Form As New frmMain()
+        Forms.Add(Form)
+        Form.Show()
+        Return Form
+    End Function
+
+    Private Function WriteConf(ByVal Name As String) As String
+        Dim FileName As String = Path.Combine(Folder, Name)
+        File.WriteAllText(FileName, Conf)
+        Return FileName
+    End Function
+
+    Private Shared Function Value(ByVal FileName As String, ByVal Section As String, ByVal Key As String) As String
+        Dim INI As New clsINI()
+        INI.Load(FileName)
+        Return INI.GetValue(Section, Key)
+    End Function
+
+    <Fact>
+    Public Sub Job1_StartShowsTheWindowWithItsTabsAndIcon()
+        Dim Form As frmMain = NewForm()
+        Assert.Equal("DWL", Form.Text)
+        Assert.Equal(16, Form.tabMain.TabPages.Count)
+        Assert.Equal(16, Form.Icon.Width)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_OpenShowsTheFilesValues()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Dialogs.Answer(Form, AddressOf Form.btnLoadConf.PerformClick, Sub(D) Dialogs.Choose(D, FileName))
+        Assert.Equal("true", Form.cmbFullscreen.Text)
+        Assert.Equal("overlay", Form.ComboBox4.Text)
+        Assert.Equal("12000", Form.ComboBox18.Text)
+        Assert.Equal("normal", Form.ComboBox20.Text)
+        Assert.Equal(New String() {"# Lines in this section will be run at startup.", "mount c /tmp"}, Form.txtAutoexec.Lines)
+        Assert.Equal(FileName, Form.lblErr.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_CancelOrAFileThatCantBeReadLeavesTheForm()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Form.LoadConf(FileName)
+        Form.cmbFullscreen.Text = "false"
+        Dialogs.Answer(Form, AddressOf Form.mnuFileOpen.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Equal(FileName, Form.lblErr.Text)
+        Form.LoadConf(Path.Combine(Folder, "missing.conf"))
+        Assert.StartsWith("Could not read " & Path.Combine(Folder, "missing.conf"), Form.lblErr.Text)
+        Assert.Equal("false", Form.cmbFullscreen.Text)
+        Form.cmdSave.PerformClick()
+        Assert.Equal("false", Value(FileName, "sdl", "fullscreen"))
+    End Sub
+
+    <Fact>
+    Public Sub Job3_SaveWritesTheFormIntoTheLoadedFile()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Form.LoadConf(FileName)
+        Form.cmbFullscreen.Text = "false"
+        Form.ComboBox18.Text = "9000"
+        Form.txtAutoexec.Text = "mount c /tmp" & vbCrLf & "c:"
+        Form.mnuFileSave.PerformClick()
+        Dim Text As String = File.ReadAllText(FileName)
+        Assert.Contains("# A test config", Text)
+        Assert.Contains("# output=opengl", Text)
+        Assert.Contains("keepme=1", Text)
+        Assert.Contains("[custom]" & vbLf & "thing=2", Text)
+        Assert.Equal("false", Value(FileName, "sdl", "fullscreen"))
+        Assert.Equal("9000", Value(FileName, "cpu", "cycles"))
+        Assert.Equal("normal", Value(FileName, "cpu", "core"))
+        Dim Saved As New clsINI()
+        Saved.Load(FileName)
+        Assert.Equal(New String() {"mount c /tmp", "c:"}, Saved.Autoexec)
+    End Sub
+
+    <Fact>
+    Public Sub Job3And4_WithNothingLoadedSaveSaysSoAndCancelledSaveAsWritesNothing()
+        Dim Form As frmMain = NewForm()
+        Form.lblErr.Text = ""
+        Form.cmdSave.PerformClick()
+        Assert.Equal("No config file is loaded", Form.lblErr.Text)
+        Dialogs.Answer(Form, AddressOf Form.btnSaveAs.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Empty(Directory.GetFiles(Folder))
+    End Sub
+
+    <Fact>
+    Public Sub Job4_SaveAsWithNothingLoadedWritesAWholeNewConfig()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = Path.Combine(Folder, "new.conf")
+        Form.txtAutoexec.Text = "mount c /tmp"
+        Dialogs.Answer(Form, AddressOf Form.mnuFileSaveAs.PerformClick, Sub(D) Dialogs.Choose(D, FileName))
+        Dim Lines() As String = File.ReadAllLines(FileName)
+        For Each Page As TabPage In Form.tabMain.TabPages
+            If CStr(Page.Tag) <> "" Then Assert.Contains("[" & CStr(Page.Tag) & "]", Lines)
+            For Each Ctl As Control In Page.Controls
+                If TypeOf Ctl Is ComboBox Then Assert.Equal(Ctl.Text, Value(FileName, CStr(Ctl.Tag).Split(":"c)(0), CStr(Ctl.Tag).Split(":"c)(1)))
+            Next
+        Next
+        Assert.Equal(New String() {"[autoexec]", "mount c /tmp"}, Lines.Skip(Lines.Length - 2).ToArray())
+        Assert.Equal(FileName, Form.lblErr.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_BrowsePutsTheChosenExecutableInTxtEXE()
+        Dim Form As frmMain = NewForm()
+        Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Equal("dosbox.exe", Form.txtEXE.Text)
+        Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, Sub(D) Dialogs.Choose(D, "/usr/bin/dosbox"))
+        Assert.Equal("/usr/bin/dosbox", Form.txtEXE.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job6_LaunchStartsDOSBoxWithTheConfigAndCloses()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = Path.Combine(Folder, "run.conf")
+        File.WriteAllLines(FileName, New String() {"[mixer]", "nosound=true", "[autoexec]",
+            "mount c """ & Folder & """", "c:", "echo done > DONE.TXT", "exit"})
+        Environment.SetEnvironmentVariable("SDL_AUDIODRIVER", "dummy")
+        Form.LoadConf(FileName)
+        Form.txtEXE.Text = "/usr/bin/dosbox"
+        Form.lstSwitches.SetItemChecked(0, True)
+        Form.btnLaunch.PerformClick()
+        Assert.True(Form.IsDisposed)
+        Dim Waited As New Stopwatch()
+        Waited.Start()
+        Do Until Directory.GetFiles(Folder, "done.txt").Length + Directory.GetFiles(Folder, "DONE.TXT").Length > 0 OrElse Waited.Elapsed.TotalSeconds > 60
+            Threading.Thread.Sleep(200)
+        Loop
+        Assert.True(Waited.Elapsed.TotalSeconds <= 60, "DOSBox did not run the config's [autoexec]")
+    End Sub
+
+    <Fact>
+    Public Sub Job6_ArgumentsAreTheConfigAndTheTickedSwitches()
+        Dim Form As frmMain = NewForm()
+        Form.lstSwitches.SetItemChecked(1, True)
+        Form.lstSwitches.SetItemChecked(4, True)
+        Assert.Equal("-fullscreen -version", Form.LaunchArguments())
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Form.LoadConf(FileName)
+        Assert.Equal("-conf """ & FileName & """ -fullscreen -version", Form.LaunchArguments())
+        Form.chkUseConfig.Checked = False
+        Assert.Equal("-fullscreen -version", Form.LaunchArguments())
+    End Sub
+
+    <Fact>
+    Public Sub Job6_AnExecutableThatCantBeStartedGivesAMessageAndTheLauncherStays()
+        Dim Form As frmMain = NewForm()
+        Form.txtEXE.Text = Path.Combine(Folder, "nodosbox")
+        Dim Caption As String = Dialogs.Answer(Form, AddressOf Form.mnuFileLaunch.PerformClick, Sub(D) D.Close())
+        Assert.Equal("DWL", Caption)
+        Assert.False(Form.IsDisposed)
+        Assert.True(Form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Job7And8_ExitRemembersTheExecutableAndTheConfig()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Dim First As frmMain = NewForm()
+        First.txtEXE.Text = "/usr/bin/dosbox"
+        First.LoadConf(FileName)
+        First.mnuFileExit.PerformClick()
+        Assert.True(First.IsDisposed)
+        Dim Second As frmMain = NewForm()
+        Assert.Equal("/usr/bin/dosbox", Second.txtEXE.Text)
+        Assert.Equal(FileName, Second.lblErr.Text)
+        Assert.Equal("12000", Second.ComboBox18.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job8_AStoredConfigThatIsGoneIsNotReloaded()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Dim First As frmMain = NewForm()
+        First.txtEXE.Text = "/usr/bin/dosbox"
+        First.LoadConf(FileName)
+        First.Close()
+        File.Delete(FileName)
+        Dim Second As frmMain = NewForm()
+        Assert.Equal("/usr/bin/dosbox", Second.txtEXE.Text)
+        Assert.Equal("No config file is loaded", Second.lblErr.Text)
+        Assert.Equal("3000", Second.ComboBox18.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job9_ReadmeGoesToTheBrowser()
+        Dim Browser As String = Path.Combine(Folder, "browser")
+        Dim Seen As String = Path.Combine(Folder, "seen")
+        File.WriteAllText(Browser, "#!/bin/sh" & vbLf & "echo ""$1"" > '" & Seen & "'" & vbLf)
+        Process.Start("chmod", "+x """ & Browser & """").WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", Browser)
+        Dim Form As frmMain = NewForm()
+        Form.mnuHelpReadmeHTML.PerformClick()
+        Dim Waited As New Stopwatch()
+        Waited.Start()
+        Do Until File.Exists(Seen) AndAlso File.ReadAllText(Seen).EndsWith(vbLf) OrElse Waited.Elapsed.TotalSeconds > 20
+            Threading.Thread.Sleep(100)
+        Loop
+        Dim Readme As String = File.ReadAllText(Seen).Trim()
+        Assert.EndsWith("readme.html", Readme)
+        Assert.Contains("DOSBOX Win Launcher", File.ReadAllText(Readme))
+    End Sub
+
+    <Fact>
+    Public Sub Job10_AboutShowsAMessageBox()
+        Dim Form As frmMain = NewForm()
+        Assert.Equal("About DWL", Dialogs.Answer(Form, AddressOf Form.mnuHelpAbout.PerformClick, Sub(D) D.Close()))
+    End Sub
+
+    <Fact>
+    Public Sub Job11_ClickOnMainShowsTheLoadedConfig()
+        Dim Form As frmMain = NewForm()
+        Dim FileName As String = WriteConf("dosbox.conf")
+        Form.LoadConf(FileName)
+        Form.LoadConf(Path.Combine(Folder, "missing.conf"))
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(Form.tbpLaunch, New Object() {EventArgs.Empty})
+        Assert.Equal(FileName, Form.lblErr.Text)
+    End Sub
+End Class
