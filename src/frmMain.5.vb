@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' The form's handlers: a menu item and its button share one handler.
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ' The forms share one UI thread's worth of state: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -90,7 +88,7 @@ Public Class frmMainTests
         Dim FileName As String = WriteConf("dosbox.conf")
         Form.LoadConf(FileName)
         Form.cmbFullscreen.Text = "false"
-        Dialogs.Answer(Form, AddressOf Form.mnuFileOpen.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Equal("Open", Dialogs.Answer(Form, AddressOf Form.mnuFileOpen.PerformClick, AddressOf Dialogs.Cancel))
         Assert.Equal(FileName, Form.lblErr.Text)
         Form.LoadConf(Path.Combine(Folder, "missing.conf"))
         Assert.StartsWith("Could not read " & Path.Combine(Folder, "missing.conf"), Form.lblErr.Text)
@@ -127,7 +125,7 @@ Public Class frmMainTests
         Form.lblErr.Text = ""
         Form.cmdSave.PerformClick()
         Assert.Equal("No config file is loaded", Form.lblErr.Text)
-        Dialogs.Answer(Form, AddressOf Form.btnSaveAs.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Equal("Save As", Dialogs.Answer(Form, AddressOf Form.btnSaveAs.PerformClick, AddressOf Dialogs.Cancel))
         Assert.Empty(Directory.GetFiles(Folder))
     End Sub
 
@@ -151,7 +149,7 @@ Public Class frmMainTests
     <Fact>
     Public Sub Job5_BrowsePutsTheChosenExecutableInTxtEXE()
         Dim Form As frmMain = NewForm()
-        Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, AddressOf Dialogs.Cancel)
+        Assert.Equal("Open", Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, AddressOf Dialogs.Cancel))
         Assert.Equal("dosbox.exe", Form.txtEXE.Text)
         Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, Sub(D) Dialogs.Choose(D, "/usr/bin/dosbox"))
         Assert.Equal("/usr/bin/dosbox", Form.txtEXE.Text)
