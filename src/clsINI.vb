@@ -110,7 +110,7 @@ Public Class clsINI
     End Function
 
     ''' <summary>
-    ''' The index of the Key=... line in Section, or -1. Comment lines never match.
+    ''' The index of the Key=... line in Section, or -1. A # comment line never matches: no key starts with #.
     ''' </summary>
     Private Function FindKey(ByVal Section As String, ByVal Key As String) As Integer
         Dim Header As Integer = FindSection(Section)
@@ -118,8 +118,7 @@ Public Class clsINI
         For Index As Integer = Header + 1 To SectionEnd(Header) - 1
             Dim Line As String = m_Lines(Index).Trim()
             Dim EqualsAt As Integer = Line.IndexOf("="c)
-            If Not Line.StartsWith("#") AndAlso EqualsAt > 0 AndAlso _
-                String.Compare(Line.Substring(0, EqualsAt).Trim(), Key, True) = 0 Then Return Index
+            If EqualsAt > 0 AndAlso String.Compare(Line.Substring(0, EqualsAt).Trim(), Key, True) = 0 Then Return Index
         Next
         Return -1
     End Function
