@@ -10,6 +10,7 @@ Public Class frmMainTests
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly Forms As New List(Of frmMain)
+    Private ReadOnly ConfFile As String = Path.Combine(Folder, "dosbox.conf")
 
     Private Const Conf As String =
         "# A test config" & vbLf &
@@ -31,6 +32,7 @@ Public Class frmMainTests
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
+        File.WriteAllText(ConfFile, Conf)
         Registry.CurrentUser.DeleteSubKeyTree("Software\DWL", False)
     End Sub
 
@@ -47,12 +49,6 @@ Public Class frmMainTests
         Forms.Add(Form)
         Form.Show()
         Return Form
-    End Function
-
-    Private Function WriteConf(ByVal Name As String) As String
-        Dim FileName As String = Path.Combine(Folder, Name)
-        File.WriteAllText(FileName, Conf)
-        Return FileName
     End Function
 
     Private Shared Function Value(ByVal FileName As String, ByVal Section As String, ByVal Key As String) As String
@@ -72,50 +68,47 @@ Public Class frmMainTests
     <Fact>
     Public Sub Job2_OpenShowsTheFilesValues()
         Dim Form As frmMain = NewForm()
-        Dim FileName As String = WriteConf("dosbox.conf")
-        Dialogs.Answer(Form, AddressOf Form.btnLoadConf.PerformClick, Sub(D) Dialogs.Choose(D, FileName))
+        Dialogs.Answer(Form, AddressOf Form.btnLoadConf.PerformClick, Sub(D) Dialogs.Choose(D, ConfFile))
         Assert.Equal("true", Form.cmbFullscreen.Text)
         Assert.Equal("overlay", Form.ComboBox4.Text)
         Assert.Equal("12000", Form.ComboBox18.Text)
         Assert.Equal("normal", Form.ComboBox20.Text)
         Assert.Equal(New String() {"# Lines in this section will be run at startup.", "mount c /tmp"}, Form.txtAutoexec.Lines)
-        Assert.Equal(FileName, Form.lblErr.Text)
+        Assert.Equal(ConfFile, Form.lblErr.Text)
     End Sub
 
     <Fact>
     Public Sub Job2_CancelOrAFileThatCantBeReadLeavesTheForm()
         Dim Form As frmMain = NewForm()
-        Dim FileName As String = WriteConf("dosbox.conf")
-        Form.LoadConf(FileName)
+        Form.LoadConf(ConfFile)
         Form.cmbFullscreen.Text = "false"
         Assert.Equal("Open", Dialogs.Answer(Form, AddressOf Form.mnuFileOpen.PerformClick, AddressOf Dialogs.Cancel))
-        Assert.Equal(FileName, Form.lblErr.Text)
+        Assert.Equal(ConfFile, Form.lblErr.Text)
         Form.LoadConf(Path.Combine(Folder, "missing.conf"))
         Assert.StartsWith("Could not read " & Path.Combine(Folder, "missing.conf"), Form.lblErr.Text)
         Assert.Equal("false", Form.cmbFullscreen.Text)
         Form.cmdSave.PerformClick()
-        Assert.Equal("false", Value(FileName, "sdl", "fullscreen"))
+        Assert.Equal("false", Value(ConfFile, "sdl", "fullscreen"))
     End Sub
 
     <Fact>
     Public Sub Job3_SaveWritesTheFormIntoTheLoadedFile()
         Dim Form As frmMain = NewForm()
-        Dim FileName As String = WriteConf("dosbox.conf")
-        Form.LoadConf(FileName)
+        Form.LoadConf(ConfFile)
         Form.cmbFullscreen.Text = "false"
         Form.ComboBox18.Text = "9000"
         Form.txtAutoexec.Text = "mount c /tmp" & vbCrLf & "c:"
         Form.mnuFileSave.PerformClick()
-        Dim Text As String = File.ReadAllText(FileName)
+        Dim Text As String = File.ReadAllText(ConfFile)
         Assert.Contains("# A test config", Text)
         Assert.Contains("# output=opengl", Text)
         Assert.Contains("keepme=1", Text)
         Assert.Contains("[custom]" & vbLf & "thing=2", Text)
-        Assert.Equal("false", Value(FileName, "sdl", "fullscreen"))
-        Assert.Equal("9000", Value(FileName, "cpu", "cycles"))
-        Assert.Equal("normal", Value(FileName, "cpu", "core"))
+        Assert.Equal("false", Value(ConfFile, "sdl", "fullscreen"))
+        Assert.Equal("9000", Value(ConfFile, "cpu", "cycles"))
+        Assert.Equal("normal", Value(ConfFile, "cpu", "core"))
         Dim Saved As New clsINI()
-        Saved.Load(FileName)
+        Saved.Load(ConfFile)
         Assert.Equal(New String() {"mount c /tmp", "c:"}, Saved.Autoexec)
     End Sub
 
@@ -126,7 +119,7 @@ Public Class frmMainTests
         Form.cmdSave.PerformClick()
         Assert.Equal("No config file is loaded", Form.lblErr.Text)
         Assert.Equal("Save As", Dialogs.Answer(Form, AddressOf Form.btnSaveAs.PerformClick, AddressOf Dialogs.Cancel))
-        Assert.Empty(Directory.GetFiles(Folder))
+        Assert.Equal(New String() {ConfFile}, Directory.GetFiles(Folder))
     End Sub
 
     <Fact>
@@ -181,9 +174,8 @@ Public Class frmMainTests
         Form.lstSwitches.SetItemChecked(1, True)
         Form.lstSwitches.SetItemChecked(4, True)
         Assert.Equal("-fullscreen -version", Form.LaunchArguments())
-        Dim FileName As String = WriteConf("dosbox.conf")
-        Form.LoadConf(FileName)
-        Assert.Equal("-conf """ & FileName & """ -fullscreen -version", Form.LaunchArguments())
+        Form.LoadConf(ConfFile)
+        Assert.Equal("-conf """ & ConfFile & """ -fullscreen -version", Form.LaunchArguments())
         Form.chkUseConfig.Checked = False
         Assert.Equal("-fullscreen -version", Form.LaunchArguments())
     End Sub
@@ -200,26 +192,24 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub Job7And8_ExitRemembersTheExecutableAndTheConfig()
-        Dim FileName As String = WriteConf("dosbox.conf")
         Dim First As frmMain = NewForm()
         First.txtEXE.Text = "/usr/bin/dosbox"
-        First.LoadConf(FileName)
+        First.LoadConf(ConfFile)
         First.mnuFileExit.PerformClick()
         Assert.True(First.IsDisposed)
         Dim Second As frmMain = NewForm()
         Assert.Equal("/usr/bin/dosbox", Second.txtEXE.Text)
-        Assert.Equal(FileName, Second.lblErr.Text)
+        Assert.Equal(ConfFile, Second.lblErr.Text)
         Assert.Equal("12000", Second.ComboBox18.Text)
     End Sub
 
     <Fact>
     Public Sub Job8_AStoredConfigThatIsGoneIsNotReloaded()
-        Dim FileName As String = WriteConf("dosbox.conf")
         Dim First As frmMain = NewForm()
         First.txtEXE.Text = "/usr/bin/dosbox"
-        First.LoadConf(FileName)
+        First.LoadConf(ConfFile)
         First.Close()
-        File.Delete(FileName)
+        File.Delete(ConfFile)
         Dim Second As frmMain = NewForm()
         Assert.Equal("/usr/bin/dosbox", Second.txtEXE.Text)
         Assert.Equal("No config file is loaded", Second.lblErr.Text)
@@ -254,11 +244,10 @@ Public Class frmMainTests
     <Fact>
     Public Sub Job11_ClickOnMainShowsTheLoadedConfig()
         Dim Form As frmMain = NewForm()
-        Dim FileName As String = WriteConf("dosbox.conf")
-        Form.LoadConf(FileName)
+        Form.LoadConf(ConfFile)
         Form.LoadConf(Path.Combine(Folder, "missing.conf"))
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
             .Invoke(Form.tbpLaunch, New Object() {EventArgs.Empty})
-        Assert.Equal(FileName, Form.lblErr.Text)
+        Assert.Equal(ConfFile, Form.lblErr.Text)
     End Sub
 End Class
