@@ -33,7 +33,7 @@ Partial Public Class frmMain
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdSave.Click, mnuFileSave.Click
         If INI.FileName = "" Then
-            lblErr.Text = "No config file is loaded"
+            ShowLoaded()
         Else
             SaveConf(INI.FileName)
         End If
