@@ -51,10 +51,10 @@ Public Class frmMainTests
         Return Form
     End Function
 
-    Private Shared Function Value(ByVal FileName As String, ByVal Section As String, ByVal Key As String) As String
+    Private Shared Function Saved(ByVal FileName As String) As clsINI
         Dim INI As New clsINI()
         INI.Load(FileName)
-        Return INI.GetValue(Section, Key)
+        Return INI
     End Function
 
     <Fact>
@@ -88,7 +88,7 @@ Public Class frmMainTests
         Assert.StartsWith("Could not read " & Path.Combine(Folder, "missing.conf"), Form.lblErr.Text)
         Assert.Equal("false", Form.cmbFullscreen.Text)
         Form.cmdSave.PerformClick()
-        Assert.Equal("false", Value(ConfFile, "sdl", "fullscreen"))
+        Assert.Equal("false", Saved(ConfFile).GetValue("sdl", "fullscreen"))
     End Sub
 
     <Fact>
@@ -104,12 +104,11 @@ Public Class frmMainTests
         Assert.Contains("# output=opengl", Text)
         Assert.Contains("keepme=1", Text)
         Assert.Contains("[custom]" & vbLf & "thing=2", Text)
-        Assert.Equal("false", Value(ConfFile, "sdl", "fullscreen"))
-        Assert.Equal("9000", Value(ConfFile, "cpu", "cycles"))
-        Assert.Equal("normal", Value(ConfFile, "cpu", "core"))
-        Dim Saved As New clsINI()
-        Saved.Load(ConfFile)
-        Assert.Equal(New String() {"mount c /tmp", "c:"}, Saved.Autoexec)
+        Dim INI As clsINI = Saved(ConfFile)
+        Assert.Equal("false", INI.GetValue("sdl", "fullscreen"))
+        Assert.Equal("9000", INI.GetValue("cpu", "cycles"))
+        Assert.Equal("normal", INI.GetValue("cpu", "core"))
+        Assert.Equal(New String() {"mount c /tmp", "c:"}, INI.Autoexec)
     End Sub
 
     <Fact>
@@ -129,10 +128,11 @@ Public Class frmMainTests
         Form.txtAutoexec.Text = "mount c /tmp"
         Dialogs.Answer(Form, AddressOf Form.mnuFileSaveAs.PerformClick, Sub(D) Dialogs.Choose(D, FileName))
         Dim Lines() As String = File.ReadAllLines(FileName)
+        Dim INI As clsINI = Saved(FileName)
         For Each Page As TabPage In Form.tabMain.TabPages
             If CStr(Page.Tag) <> "" Then Assert.Contains("[" & CStr(Page.Tag) & "]", Lines)
             For Each Ctl As Control In Page.Controls
-                If TypeOf Ctl Is ComboBox Then Assert.Equal(Ctl.Text, Value(FileName, CStr(Ctl.Tag).Split(":"c)(0), CStr(Ctl.Tag).Split(":"c)(1)))
+                If TypeOf Ctl Is ComboBox Then Assert.Equal(Ctl.Text, INI.GetValue(CStr(Ctl.Tag).Split(":"c)(0), CStr(Ctl.Tag).Split(":"c)(1)))
             Next
         Next
         Assert.Equal(New String() {"[autoexec]", "mount c /tmp"}, Lines.Skip(Lines.Length - 2).ToArray())
