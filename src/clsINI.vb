@@ -6,6 +6,11 @@
 Public Class clsINI
     Private m_Lines As New List(Of String)
     Private m_FileName As String = ""
+    ''' <summary>
+    ''' What Save writes in: UTF-8, or Latin-1 for a loaded file that isn't UTF-8 (one written in a code
+    ''' page), so that each of its bytes is written back as it was read.
+    ''' </summary>
+    Private m_Encoding As Encoding = New UTF8Encoding(False)
 
     ''' <summary>
     ''' The file last loaded or saved; "" while there is none.
@@ -21,16 +26,24 @@ Public Class clsINI
     ''' as they were.
     ''' </summary>
     Public Sub Load(ByVal FileName As String)
-        Dim Lines() As String = File.ReadAllLines(FileName)
+        Dim FileEncoding As Encoding = New UTF8Encoding(False, True)
+        Dim Lines() As String
+        Try
+            Lines = File.ReadAllLines(FileName, FileEncoding)
+        Catch ex As DecoderFallbackException
+            FileEncoding = Encoding.GetEncoding("iso-8859-1")
+            Lines = File.ReadAllLines(FileName, FileEncoding)
+        End Try
         m_Lines = New List(Of String)(Lines)
         m_FileName = FileName
+        m_Encoding = FileEncoding
     End Sub
 
     ''' <summary>
-    ''' Writes the lines to the file, which becomes FileName.
+    ''' Writes the lines to the file, in the encoding they were read in, and the file becomes FileName.
     ''' </summary>
     Public Sub Save(ByVal FileName As String)
-        File.WriteAllLines(FileName, m_Lines.ToArray())
+        File.WriteAllLines(FileName, m_Lines.ToArray(), m_Encoding)
         m_FileName = FileName
     End Sub
 

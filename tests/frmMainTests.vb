@@ -93,14 +93,17 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub Job3_SaveWritesTheFormIntoTheLoadedFile()
+        ' A comment in a code page, not UTF-8, is written back byte for byte.
+        Dim Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1")
+        File.WriteAllText(ConfFile, Conf.Replace("# A test config", "# A test config f" & ChrW(&HFC) & "r DOSBox"), Latin1)
         Dim Form As frmMain = NewForm()
         Form.LoadConf(ConfFile)
         Form.cmbFullscreen.Text = "false"
         Form.ComboBox18.Text = "9000"
         Form.txtAutoexec.Text = "mount c /tmp" & vbCrLf & "c:"
         Form.mnuFileSave.PerformClick()
-        Dim Text As String = File.ReadAllText(ConfFile)
-        Assert.Contains("# A test config", Text)
+        Dim Text As String = File.ReadAllText(ConfFile, Latin1)
+        Assert.Contains("# A test config f" & ChrW(&HFC) & "r DOSBox", Text)
         Assert.Contains("# output=opengl", Text)
         Assert.Contains("keepme=1", Text)
         Assert.Contains("[custom]" & vbLf & "thing=2", Text)
