@@ -45,7 +45,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Puts every tagged section, every tagged ComboBox's text and the Autoexec lines into the config,
-    ''' then writes it to FileName, which becomes the loaded file.
+    ''' then writes it to FileName, which becomes the loaded file. A file that can't be written leaves
+    ''' the loaded file as it was, and lblErr says why.
     ''' </summary>
     Friend Sub SaveConf(ByVal FileName As String)
         For Each Page As TabPage In tabMain.TabPages
@@ -56,7 +57,12 @@ Partial Public Class frmMain
             INI.SetValue(Part(0), Part(1), Combo.Text)
         Next
         INI.Autoexec = txtAutoexec.Lines
-        INI.Save(FileName)
+        Try
+            INI.Save(FileName)
+        Catch ex As Exception
+            lblErr.Text = "Could not write " & FileName & ": " & ex.Message
+            Return
+        End Try
         ShowLoaded()
     End Sub
 

@@ -115,13 +115,21 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job3And4_WithNothingLoadedSaveSaysSoAndCancelledSaveAsWritesNothing()
+    Public Sub Job3And4_SaveWithNothingLoadedOrAFileThatCantBeWrittenSaysSoAndCancelledSaveAsWritesNothing()
         Dim Form As frmMain = NewForm()
         Form.lblErr.Text = ""
         Form.cmdSave.PerformClick()
         Assert.Equal("No config file is loaded", Form.lblErr.Text)
         Assert.Equal("Save As", Dialogs.Answer(Form, AddressOf Form.btnSaveAs.PerformClick, AddressOf Dialogs.Cancel))
         Assert.Equal(New String() {ConfFile}, Directory.GetFiles(Folder))
+        ' The loaded file's folder is gone when Save writes.
+        Dim Gone As String = Path.Combine(Folder, "gone", "dosbox.conf")
+        Directory.CreateDirectory(Path.GetDirectoryName(Gone))
+        File.Copy(ConfFile, Gone)
+        Form.LoadConf(Gone)
+        Directory.Delete(Path.GetDirectoryName(Gone), True)
+        Form.cmdSave.PerformClick()
+        Assert.StartsWith("Could not write " & Gone, Form.lblErr.Text)
     End Sub
 
     <Fact>
