@@ -95,7 +95,8 @@ Public Class frmMainTests
     Public Sub Job3_SaveWritesTheFormIntoTheLoadedFile()
         ' A comment in a code page, not UTF-8, is written back byte for byte.
         Dim Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1")
-        File.WriteAllText(ConfFile, Conf.Replace("# A test config", "# A test config f" & ChrW(&HFC) & "r DOSBox"), Latin1)
+        Dim Comment As String = "# A test config f" & ChrW(&HFC) & "r DOSBox"
+        File.WriteAllText(ConfFile, Conf.Replace("# A test config", Comment), Latin1)
         Dim Form As frmMain = NewForm()
         Form.LoadConf(ConfFile)
         Form.cmbFullscreen.Text = "false"
@@ -103,7 +104,7 @@ Public Class frmMainTests
         Form.txtAutoexec.Text = "mount c /tmp" & vbCrLf & "c:"
         Form.mnuFileSave.PerformClick()
         Dim Text As String = File.ReadAllText(ConfFile, Latin1)
-        Assert.Contains("# A test config f" & ChrW(&HFC) & "r DOSBox", Text)
+        Assert.Contains(Comment, Text)
         Assert.Contains("# output=opengl", Text)
         Assert.Contains("keepme=1", Text)
         Assert.Contains("[custom]" & vbLf & "thing=2", Text)
