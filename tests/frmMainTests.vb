@@ -2,8 +2,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The jobs of JOBS.md, through frmMain as the program joins it. The README's test command gives
-''' the run a HOME of its own, so the settings these tests store are theirs alone.
+''' What a user does with the window, through frmMain as the program joins it. The README's test
+''' command gives the run a HOME of its own, so the settings these tests store are theirs alone.
 ''' </summary>
 Public Class frmMainTests
     Implements IDisposable
@@ -58,7 +58,7 @@ Public Class frmMainTests
     End Function
 
     <Fact>
-    Public Sub Job1_StartShowsTheWindowWithItsTabsAndIcon()
+    Public Sub StartShowsTheWindowWithItsTabsAndIcon()
         Dim Form As frmMain = NewForm()
         Assert.Equal("DWL", Form.Text)
         Assert.Equal(16, Form.tabMain.TabPages.Count)
@@ -66,7 +66,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job2_OpenShowsTheFilesValues()
+    Public Sub OpenShowsTheFilesValues()
         Dim Form As frmMain = NewForm()
         Dialogs.Answer(Form, AddressOf Form.btnLoadConf.PerformClick, Sub(D) Dialogs.Choose(D, ConfFile))
         Assert.Equal("true", Form.cmbFullscreen.Text)
@@ -78,7 +78,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job2_CancelOrAFileThatCantBeReadLeavesTheForm()
+    Public Sub CancelledOpenOrAFileThatCantBeReadLeavesTheForm()
         Dim Form As frmMain = NewForm()
         Form.LoadConf(ConfFile)
         Form.cmbFullscreen.Text = "false"
@@ -92,7 +92,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job3_SaveWritesTheFormIntoTheLoadedFile()
+    Public Sub SaveWritesTheFormIntoTheLoadedFile()
         ' A comment in a code page, not UTF-8, is written back byte for byte.
         Dim Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1")
         Dim Comment As String = "# A test config f" & ChrW(&HFC) & "r DOSBox"
@@ -116,7 +116,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job3And4_SaveWithNothingLoadedOrAFileThatCantBeWrittenSaysSoAndCancelledSaveAsWritesNothing()
+    Public Sub SaveWithNothingLoadedOrAFileThatCantBeWrittenSaysSoAndCancelledSaveAsWritesNothing()
         Dim Form As frmMain = NewForm()
         Form.lblErr.Text = ""
         Form.cmdSave.PerformClick()
@@ -134,7 +134,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SaveAsWithNothingLoadedWritesAWholeNewConfig()
+    Public Sub SaveAsWithNothingLoadedWritesAWholeNewConfig()
         Dim Form As frmMain = NewForm()
         Dim FileName As String = Path.Combine(Folder, "new.conf")
         Form.txtAutoexec.Text = "mount c /tmp"
@@ -152,7 +152,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job5_BrowsePutsTheChosenExecutableInTxtEXE()
+    Public Sub BrowsePutsTheChosenExecutableInTxtEXE()
         Dim Form As frmMain = NewForm()
         Assert.Equal("Open", Dialogs.Answer(Form, AddressOf Form.btnBrowseEXE.PerformClick, AddressOf Dialogs.Cancel))
         Assert.Equal("dosbox.exe", Form.txtEXE.Text)
@@ -161,7 +161,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job6_LaunchStartsDOSBoxWithTheConfigAndCloses()
+    Public Sub LaunchStartsDOSBoxWithTheConfigAndCloses()
         Dim Form As frmMain = NewForm()
         Dim FileName As String = Path.Combine(Folder, "run.conf")
         File.WriteAllLines(FileName, New String() {"[mixer]", "nosound=true", "[autoexec]",
@@ -181,7 +181,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job6_ArgumentsAreTheConfigAndTheTickedSwitches()
+    Public Sub LaunchArgumentsAreTheConfigAndTheTickedSwitches()
         Dim Form As frmMain = NewForm()
         Form.lstSwitches.SetItemChecked(1, True)
         Form.lstSwitches.SetItemChecked(4, True)
@@ -193,7 +193,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job6_AnExecutableThatCantBeStartedGivesAMessageAndTheLauncherStays()
+    Public Sub AnExecutableThatCantBeStartedGivesAMessageAndTheLauncherStays()
         Dim Form As frmMain = NewForm()
         Form.txtEXE.Text = Path.Combine(Folder, "nodosbox")
         Dim Caption As String = Dialogs.Answer(Form, AddressOf Form.mnuFileLaunch.PerformClick, Sub(D) D.Close())
@@ -203,7 +203,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job7And8_ExitRemembersTheExecutableAndTheConfig()
+    Public Sub ExitRemembersTheExecutableAndTheConfig()
         Dim First As frmMain = NewForm()
         First.txtEXE.Text = "/usr/bin/dosbox"
         First.LoadConf(ConfFile)
@@ -216,7 +216,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job8_AStoredConfigThatIsGoneIsNotReloaded()
+    Public Sub AStoredConfigThatIsGoneIsNotReloaded()
         Dim First As frmMain = NewForm()
         First.txtEXE.Text = "/usr/bin/dosbox"
         First.LoadConf(ConfFile)
@@ -229,7 +229,7 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job9_ReadmeGoesToTheBrowser()
+    Public Sub ReadmeGoesToTheBrowser()
         Dim Browser As String = Path.Combine(Folder, "browser")
         Dim Seen As String = Path.Combine(Folder, "seen")
         File.WriteAllText(Browser, "#!/bin/sh" & vbLf & "echo ""$1"" > '" & Seen & "'" & vbLf)
@@ -248,13 +248,13 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub Job10_AboutShowsAMessageBox()
+    Public Sub AboutShowsAMessageBox()
         Dim Form As frmMain = NewForm()
         Assert.Equal("About DWL", Dialogs.Answer(Form, AddressOf Form.mnuHelpAbout.PerformClick, Sub(D) D.Close()))
     End Sub
 
     <Fact>
-    Public Sub Job11_ClickOnMainShowsTheLoadedConfig()
+    Public Sub ClickOnMainShowsTheLoadedConfig()
         Dim Form As frmMain = NewForm()
         Form.LoadConf(ConfFile)
         Form.LoadConf(Path.Combine(Folder, "missing.conf"))
