@@ -43,7 +43,7 @@ Public Class clsINI
     ''' Writes the lines to the file, in the encoding they were read in, and the file becomes FileName.
     ''' </summary>
     Public Sub Save(ByVal FileName As String)
-        File.WriteAllLines(FileName, m_Lines.ToArray(), m_Encoding)
+        File.WriteAllLines(FileName, m_Lines, m_Encoding)
         m_FileName = FileName
     End Sub
 

@@ -118,7 +118,7 @@ Partial Public Class frmMain
         For Each Item As String In lstSwitches.CheckedItems
             Arguments.Add("-" & Item.Substring(0, Item.IndexOf(" - ")))
         Next
-        Return String.Join(" ", Arguments.ToArray())
+        Return String.Join(" ", Arguments)
     End Function
 
     Private Sub mnuFileExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFileExit.Click
