@@ -67,13 +67,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Every ComboBox on the tab pages whose Tag is "section:key".
+    ''' Every ComboBox on the tab pages; the designer tags each one "section:key".
     ''' </summary>
     Private Function TaggedCombos() As List(Of ComboBox)
         Dim Combos As New List(Of ComboBox)
         For Each Page As TabPage In tabMain.TabPages
             For Each Ctl As Control In Page.Controls
-                If TypeOf Ctl Is ComboBox AndAlso CStr(Ctl.Tag) Like "*:*" Then Combos.Add(CType(Ctl, ComboBox))
+                If TypeOf Ctl Is ComboBox Then Combos.Add(CType(Ctl, ComboBox))
             Next
         Next
         Return Combos
